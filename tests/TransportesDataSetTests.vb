@@ -2,14 +2,19 @@ Public Class TransportesDataSetTests
 
     Private Shared ReadOnly Modes As SchemaSerializationMode() = {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
 
-    Private Shared Function AddTransporte(table As TransportesDataSet.TransportesDataTable, nombre As String) As TransportesDataSet.TransportesRow
-        Return table.AddTransportesRow(Guid.NewGuid(), nombre, "ES", 1D, 2D, "San Martin 100", "4444", "15-5555", "4445", Guid.NewGuid(), 3, Today, Today.AddDays(1), Guid.NewGuid(), 4, 5)
+    ' One value a column, in column order, each distinct from the others of its type.
+    Private Shared Function Valores(nombre As String) As Object()
+        Return {Guid.NewGuid(), nombre, "ES", 1D, 2D, "San Martin 100", "4444", "15-5555", "4445", Guid.NewGuid(), 3, Today, Today.AddDays(1), Guid.NewGuid(), 4, 5}
+    End Function
+
+    Private Shared Function AddTransporte(table As TransportesDataSet.TransportesDataTable, v As Object()) As TransportesDataSet.TransportesRow
+        Return table.AddTransportesRow(v(0), v(1), v(2), v(3), v(4), v(5), v(6), v(7), v(8), v(9), v(10), v(11), v(12), v(13), v(14), v(15))
     End Function
 
     Private Shared Function Sample() As TransportesDataSet
         Dim ds As New TransportesDataSet
-        AddTransporte(ds.Transportes, "Expreso Sur")
-        AddTransporte(ds.Transportes, "Transporte Norte")
+        AddTransporte(ds.Transportes, Valores("Expreso Sur"))
+        AddTransporte(ds.Transportes, Valores("Transporte Norte"))
         Return ds
     End Function
 
@@ -53,8 +58,8 @@ Public Class TransportesDataSetTests
     <Fact>
     Public Sub AddTransportesRowTakesValuesOrRowAndRefusesDuplicateOrMissingId()
         Dim t = New TransportesDataSet().Transportes
-        Dim values As Object() = {Guid.NewGuid(), "Expreso Sur", "ES", 1D, 2D, "San Martin 100", "4444", "15-5555", "4445", Guid.NewGuid(), 3, Today, Today.AddDays(1), Guid.NewGuid(), 4, 5}
-        Dim first = t.AddTransportesRow(values(0), values(1), values(2), values(3), values(4), values(5), values(6), values(7), values(8), values(9), values(10), values(11), values(12), values(13), values(14), values(15))
+        Dim values = Valores("Expreso Sur")
+        Dim first = AddTransporte(t, values)
         Assert.Equal(values, first.ItemArray)
         Dim row = t.NewTransportesRow()
         row.Id = Guid.NewGuid()
@@ -85,7 +90,7 @@ Public Class TransportesDataSetTests
     Public Sub EachPropertyWritesReadsAndNullsItsOwnColumn()
         Dim t = New TransportesDataSet().Transportes
         Dim row = t.NewTransportesRow()
-        Dim values As Object() = {Guid.NewGuid(), "Expreso Sur", "ES", 1D, 2D, "San Martin 100", "4444", "15-5555", "4445", Guid.NewGuid(), 3, Today, Today.AddDays(1), Guid.NewGuid(), 4, 5}
+        Dim values = Valores("Expreso Sur")
         For i = 0 To values.Length - 1
             CallByName(row, t.Columns(i).ColumnName, CallType.Let, values(i))
         Next
@@ -141,7 +146,7 @@ Public Class TransportesDataSetTests
             AssertSameRows(ds.Transportes, XmlRoundTrip(ds).Transportes)
         Next
         Dim table As New TransportesDataSet.TransportesDataTable
-        AddTransporte(table, "Expreso Sur")
+        AddTransporte(table, Valores("Expreso Sur"))
         AssertSameRows(table, XmlRoundTrip(table))
     End Sub
 
@@ -165,7 +170,7 @@ Public Class TransportesDataSetTests
         Dim clone = CType(ds.Clone(), TransportesDataSet)
         Assert.Equal(SchemaSerializationMode.ExcludeSchema, clone.SchemaSerializationMode)
         Assert.Equal(0, clone.Transportes.Count)
-        Assert.Equal("Expreso Sur", AddTransporte(clone.Transportes, "Expreso Sur").Nombre)
+        Assert.Equal("Expreso Sur", AddTransporte(clone.Transportes, Valores("Expreso Sur")).Nombre)
         AssertSameRows(ds.Transportes, CType(ds.Copy(), TransportesDataSet).Transportes)
         AssertSameRows(ds.Transportes, CType(ds.Transportes.Copy(), TransportesDataSet.TransportesDataTable))
     End Sub
